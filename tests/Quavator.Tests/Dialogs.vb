@@ -1,0 +1,46 @@
+Imports System.IO
+Imports System.Linq
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Answers Mono's modal dialogs from a timer, as a user would: each tick takes the topmost modal
+''' form, types the file name into its name box where one is given, and presses the named button.
+''' </summary>
+Module Dialogs
+
+    ''' <summary>The file name the last file dialog offered before it was answered.</summary>
+    Public Offered As String
+
+    Sub Answer(fileName As String, ParamArray buttons() As String)
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick,
+            Sub()
+                Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
+                If dialog Is Nothing Then Return
+                t.Dispose()
+                Dim name = dialog.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                If name IsNot Nothing Then
+                    Offered = name.Text
+                    If fileName IsNot Nothing Then name.Text = fileName
+                End If
+                ' A press that opens another dialog does not return until that one is answered.
+                If buttons.Length > 1 Then Answer(Nothing, buttons.Skip(1).ToArray())
+                dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = buttons(0)).PerformClick()
+            End Sub
+        t.Start()
+    End Sub
+
+    ''' <summary>Runs the test in a fresh current directory, where the file dialogs open.</summary>
+    Function FreshFolder() As String
+        Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        Environment.CurrentDirectory = folder
+        Return folder
+    End Function
+
+    ''' <summary>Raises a control's Click as a mouse click does; picture boxes have no PerformClick.</summary>
+    Sub Click(control As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+End Module

@@ -7,16 +7,18 @@ Public Class StartTests
         Return Application.OpenForms.Cast(Of Form)().ToArray()
     End Function
 
+    ' The test's own window opens first: an X server left with no client resets, and refuses
+    ' connections meanwhile.
     <Fact>
     Public Sub ProgramStartsAndMainWindowOpensEachNamemaker()
-        Using program = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Quavator.exe") & """") With {.UseShellExecute = False, .RedirectStandardError = True})
-            Dim started = Not program.WaitForExit(5000)
-            If started Then program.Kill()
-            Assert.True(started, program.StandardError.ReadToEnd())
-        End Using
-
         Using main As New Quavator.Form1
             main.Show()
+            Using program = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Quavator.exe") & """") With {.UseShellExecute = False, .RedirectStandardError = True})
+                Dim started = Not program.WaitForExit(5000)
+                If started Then program.Kill()
+                Assert.True(started, program.StandardError.ReadToEnd())
+            End Using
+
             For Each button In {main.Button1, main.Button2, main.Button3, main.Button4}
                 button.PerformClick()
             Next

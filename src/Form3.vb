@@ -115,10 +115,9 @@ Partial Public Class Form3
         RichTextBox1.Text = RichTextBox1.Text + "^1"
 
 
-        ' The text now ends in the two characters just added, so Length is at least 2 and this
-        ' index is never negative. Example: "ab" becomes "ab^1", Length is 4, SelectionStart is 3,
-        ' and the caret sits between "^" and "1".
-        RichTextBox1.SelectionStart = (RichTextBox1.Text.Length - 1)
+        ' The caret goes after the code just added, so what the user types next follows it.
+        ' Example: "ab" becomes "ab^1", Length is 4, and SelectionStart is 4.
+        RichTextBox1.SelectionStart = (RichTextBox1.Text.Length)
     End Sub
 
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
@@ -174,7 +173,7 @@ Partial Public Class Form3
     End Sub
 
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
-        RichTextBox1.Text = RichTextBox1.Text + "^w"
+        RichTextBox1.Text = RichTextBox1.Text + "^e"
     End Sub
 
     Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
@@ -297,7 +296,7 @@ Partial Public Class Form3
     End Sub
 
     Private Sub Button41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button41.Click
-        RichTextBox1.Text = RichTextBox1.Text + "^\"
+        RichTextBox1.Text = RichTextBox1.Text + "^/"
     End Sub
 
     Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button51.Click
@@ -505,7 +504,7 @@ Partial Public Class Form3
     End Sub
 
     Private Sub Button86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button86.Click
-        RichTextBox1.Text = RichTextBox1.Text + "B"
+        RichTextBox1.Text = RichTextBox1.Text + "^B"
     End Sub
 
     Private Sub Button89_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button89.Click

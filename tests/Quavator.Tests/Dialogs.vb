@@ -3,8 +3,9 @@ Imports System.IO
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Answers Mono's modal dialogs from a timer, as a user would: each tick takes the topmost modal
-''' form, types the file name into its name box where one is given, and presses the named button.
+''' Answers Mono's modal dialogs from a timer, as a user would: the topmost modal form gets the
+''' file name, where one is given, in its name box and the first button pressed; each further
+''' button answers the dialog that the press before it opens.
 ''' </summary>
 Module Dialogs
 

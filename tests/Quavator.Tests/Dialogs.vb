@@ -31,7 +31,7 @@ Module Dialogs
         t.Start()
     End Sub
 
-    ''' <summary>Runs the test in a fresh current directory, where the file dialogs open.</summary>
+    ''' <summary>Makes a fresh temp folder the current directory, which a started game gets as its working directory.</summary>
     Function FreshFolder() As String
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(folder)

@@ -27,6 +27,9 @@ Partial Public Class Form3
         SaveFileDialog1.FileName = "name.cfg"
         SaveFileDialog1.Filter = "cfgfile (*.cfg)|*.cfg"
         Dim mysavedia As New SaveFileDialog
+        With SaveFileDialog1
+            .Title = "Please save your Name"
+        End With
         ' Nothing is written when the dialog is cancelled or closed, so any file saved earlier
         ' stays as it was.
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -35,16 +38,16 @@ Partial Public Class Form3
             ' encodes as UTF-8 without a byte order mark. Characters below 128, including the
             ' control characters from the picture boxes, are written as single bytes.
             Dim sw As New StreamWriter(SaveFileDialog1.FileName)
+            Try
 
-            ' Write rather than WriteLine: the file holds the name exactly as it stands in the
-            ' box, with no line break added at the end.
-            sw.Write(RichTextBox1.Text)
+                ' Write rather than WriteLine: the file holds the name exactly as it stands in the
+                ' box, with no line break added at the end.
+                sw.Write(RichTextBox1.Text)
 
-            sw.Dispose()
-            sw.Close()
-            With SaveFileDialog1
-                .Title = "Please save your Name"
-            End With
+            Finally
+                sw.Dispose()
+                sw.Close()
+            End Try
 
         End If
 

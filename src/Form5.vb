@@ -22,18 +22,20 @@ Public Class Form5
         SaveFileDialog1.FileName = "name.cfg"
         SaveFileDialog1.Filter = "cfgfile (*.cfg)|*.cfg"
         Dim objsave As New SaveFileDialog
+        With SaveFileDialog1
+            .Title = "Please save your Name"
+        End With
 
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim sw As New System.IO.StreamWriter(SaveFileDialog1.FileName)
-            ' The whole box is written as-is, prefix included, and replaces any existing file of
-            ' that name.
-            sw.Write(RichTextBox1.Text)
-            sw.Dispose()
-            sw.Close()
-
-            With SaveFileDialog1
-                .Title = "Please save your Name"
-            End With
+            Try
+                ' The whole box is written as-is, prefix included, and replaces any existing file of
+                ' that name.
+                sw.Write(RichTextBox1.Text)
+            Finally
+                sw.Dispose()
+                sw.Close()
+            End Try
         End If
 
     End Sub

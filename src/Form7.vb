@@ -15,18 +15,19 @@ Public Class Form7
         SaveFileDialog1.Filter = "cfgfile (*.cfg)|*.cfg"
 
         Dim save As New SaveFileDialog
+        With SaveFileDialog1
+            .Title = "Please save your Name"
+        End With
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim wFile As New IO.StreamWriter(SaveFileDialog1.FileName)
-            ' The text is written as-is, so the file holds one console line such as "seta name
-            ' ^1Foo", which the game runs via /exec.
-            wFile.Write(RichTextBox1.Text)
-            wFile.Dispose()
-            wFile.Close()
-            With SaveFileDialog1
-                ' The dialog has already closed here, so this title only shows from the next Save
-                ' press on.
-                .Title = "Please save your Name"
-            End With
+            Try
+                ' The text is written as-is, so the file holds one console line such as "seta name
+                ' ^1Foo", which the game runs via /exec.
+                wFile.Write(RichTextBox1.Text)
+            Finally
+                wFile.Dispose()
+                wFile.Close()
+            End Try
         End If
 
     End Sub

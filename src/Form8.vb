@@ -15,6 +15,9 @@ Public Class Form8
         ' without renaming.
         Me.SaveFileDialog1.FileName = "name.cfg"
         Me.SaveFileDialog1.Filter = "cfgfile (*.cfg)|*.cfg"
+        With Me.SaveFileDialog1
+            .Title = "Please save your Name"
+        End With
         If Me.SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             'Put the contents of the richtextbox into a new file
             'the name used is what the user entered in the SaveFileDialog
@@ -22,12 +25,12 @@ Public Class Form8
             ' The text is written exactly as shown, with the "seta name " prefix, so the file
             ' holds one console command that /exec can run. This constructor replaces any existing
             ' file at that path.
-            writer.Write(Me.RichTextBox1.Text)
-            writer.Dispose()
-            writer.Close()
-            With Me.SaveFileDialog1
-                .Title = "Please save your Name"
-            End With
+            Try
+                writer.Write(Me.RichTextBox1.Text)
+            Finally
+                writer.Dispose()
+                writer.Close()
+            End Try
         End If
     End Sub
 

@@ -26,7 +26,6 @@ Partial Public Class Form3
         ' lists only .cfg files.
         SaveFileDialog1.FileName = "name.cfg"
         SaveFileDialog1.Filter = "cfgfile (*.cfg)|*.cfg"
-        Dim mysavedia As New SaveFileDialog
         With SaveFileDialog1
             .Title = "Please save your Name"
         End With

@@ -21,7 +21,6 @@ Public Class Form5
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         SaveFileDialog1.FileName = "name.cfg"
         SaveFileDialog1.Filter = "cfgfile (*.cfg)|*.cfg"
-        Dim objsave As New SaveFileDialog
         With SaveFileDialog1
             .Title = "Please save your Name"
         End With

@@ -14,7 +14,6 @@ Public Class Form7
         SaveFileDialog1.FileName = "name.cfg"
         SaveFileDialog1.Filter = "cfgfile (*.cfg)|*.cfg"
 
-        Dim save As New SaveFileDialog
         With SaveFileDialog1
             .Title = "Please save your Name"
         End With

@@ -1,5 +1,3 @@
-Imports System.IO.StreamWriter
-
 ''' <summary>
 ''' Builds a name line in RichTextBox1, which starts as "seta name " in the designer. Each colour
 ''' button appends a caret and one character, so clicks add codes in the order they are pressed.

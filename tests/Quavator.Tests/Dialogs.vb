@@ -39,6 +39,16 @@ Module Dialogs
         Return folder
     End Function
 
+    ''' <summary>Opens the namemaker and clicks the named controls in turn.</summary>
+    Function Clicked(form As Type, controls As String) As Form
+        Dim namemaker = CType(Activator.CreateInstance(form), Form)
+        namemaker.Show()
+        For Each name In controls.Split(" "c)
+            Click(namemaker.Controls(name))
+        Next
+        Return namemaker
+    End Function
+
     ''' <summary>Raises a control's Click as a mouse click does; picture boxes have no PerformClick.</summary>
     Sub Click(control As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})

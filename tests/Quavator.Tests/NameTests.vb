@@ -1,15 +1,5 @@
 Public Class NameTests
 
-    ''' <summary>Opens the namemaker and clicks the named controls in turn.</summary>
-    Private Shared Function Clicked(form As Type, controls As String) As Form
-        Dim namemaker = CType(Activator.CreateInstance(form), Form)
-        namemaker.Show()
-        For Each name In controls.Split(" "c)
-            Click(namemaker.Controls(name))
-        Next
-        Return namemaker
-    End Function
-
     Private Shared Function NameBox(namemaker As Form) As RichTextBox
         Return CType(namemaker.Controls("RichTextBox1"), RichTextBox)
     End Function

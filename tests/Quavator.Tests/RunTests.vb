@@ -10,11 +10,8 @@ Public Class RunTests
     Private Shared Function Run(form As Type, game As String, button As String) As String
         Dim log = Path.Combine(Games, Path.ChangeExtension(game, ".log"))
         File.Delete(log)
-        Using namemaker = CType(Activator.CreateInstance(form), Form)
-            namemaker.Show()
-            Answer(Path.Combine(Games, game), button)
-            CType(namemaker.Controls("Button60"), Button).PerformClick()
-        End Using
+        Answer(Path.Combine(Games, game), button)
+        Clicked(form, "Button60").Dispose()
         Assert.Equal(game, Offered)
         Return log
     End Function

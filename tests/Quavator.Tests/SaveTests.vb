@@ -4,12 +4,8 @@ Public Class SaveTests
 
     ''' <summary>Clicks a code button, then Save, and answers the save dialog with cfg and buttons.</summary>
     Private Shared Sub Save(form As Type, codeButton As String, cfg As String, ParamArray buttons() As String)
-        Using namemaker = CType(Activator.CreateInstance(form), Form)
-            namemaker.Show()
-            CType(namemaker.Controls(codeButton), Button).PerformClick()
-            Answer(cfg, buttons)
-            CType(namemaker.Controls("Button2"), Button).PerformClick()
-        End Using
+        Answer(cfg, buttons)
+        Clicked(form, codeButton & " Button2").Dispose()
         Assert.Equal("name.cfg", Offered)
     End Sub
 
